@@ -4,8 +4,164 @@ Option Explicit On
 Partial Public Class CdI_TabelleDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class Sito_PuntualeDataTable
         Inherits Global.System.Data.TypedTableBase(Of Sito_PuntualeRow)
+        
+        Private columnpkey_spu As Global.System.Data.DataColumn
+        
+        Private columnubicazione_prov As Global.System.Data.DataColumn
+        
+        Private columnubicazione_com As Global.System.Data.DataColumn
+        
+        Private columnID_SPU As Global.System.Data.DataColumn
+        
+        Private columncoord_X As Global.System.Data.DataColumn
+        
+        Private columncoord_Y As Global.System.Data.DataColumn
+        
+        Private columnmod_identcoord As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Sito_Puntuale"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pkey_spuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpkey_spu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ubicazione_provColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnubicazione_prov
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ubicazione_comColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnubicazione_com
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ID_SPUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID_SPU
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property coord_XColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncoord_X
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property coord_YColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncoord_Y
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property mod_identcoordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmod_identcoord
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Sito_PuntualeRowChanging As Sito_PuntualeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Sito_PuntualeRowChanged As Sito_PuntualeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Sito_PuntualeRowDeleting As Sito_PuntualeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Sito_PuntualeRowDeleted As Sito_PuntualeRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnpkey_spu = MyBase.Columns("pkey_spu")
+            Me.columnubicazione_prov = MyBase.Columns("ubicazione_prov")
+            Me.columnubicazione_com = MyBase.Columns("ubicazione_com")
+            Me.columnID_SPU = MyBase.Columns("ID_SPU")
+            Me.columncoord_X = MyBase.Columns("coord_X")
+            Me.columncoord_Y = MyBase.Columns("coord_Y")
+            Me.columnmod_identcoord = MyBase.Columns("mod_identcoord")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnpkey_spu = New Global.System.Data.DataColumn("pkey_spu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpkey_spu)
+            Me.columnubicazione_prov = New Global.System.Data.DataColumn("ubicazione_prov", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnubicazione_prov)
+            Me.columnubicazione_com = New Global.System.Data.DataColumn("ubicazione_com", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnubicazione_com)
+            Me.columnID_SPU = New Global.System.Data.DataColumn("ID_SPU", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID_SPU)
+            Me.columncoord_X = New Global.System.Data.DataColumn("coord_X", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncoord_X)
+            Me.columncoord_Y = New Global.System.Data.DataColumn("coord_Y", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncoord_Y)
+            Me.columnmod_identcoord = New Global.System.Data.DataColumn("mod_identcoord", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmod_identcoord)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnpkey_spu}, true))
+            Me.columnpkey_spu.AllowDBNull = false
+            Me.columnpkey_spu.Unique = true
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -570,6 +726,277 @@ Partial Public Class CdI_TabelleDataSet
             Return Me.IsNull(Me.tableCurve.pkey_parpuColumn)
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setpkey_parpuNull()
+            Me(Me.tableCurve.pkey_parpuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Iscond_curveNull() As Boolean
+            Return Me.IsNull(Me.tableCurve.cond_curveColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setcond_curveNull()
+            Me(Me.tableCurve.cond_curveColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsvarxNull() As Boolean
+            Return Me.IsNull(Me.tableCurve.varxColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetvarxNull()
+            Me(Me.tableCurve.varxColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsvaryNull() As Boolean
+            Return Me.IsNull(Me.tableCurve.varyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetvaryNull()
+            Me(Me.tableCurve.varyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_aff_misuraRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_aff_misura As DES_aff_misuraDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_aff_misura = CType(Me.Table,DES_aff_misuraDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property aff_misura() As String
+            Get
+                Return CType(Me(Me.tableDES_aff_misura.aff_misuraColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_aff_misura.aff_misuraColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_classe_indagineRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_classe_indagine As DES_classe_indagineDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_classe_indagine = CType(Me.Table,DES_classe_indagineDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property id_cla() As String
+            Get
+                Return CType(Me(Me.tableDES_classe_indagine.id_claColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_classe_indagine.id_claColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetANA_ParametriRows() As ANA_ParametriRow()
+            If (Me.Table.ChildRelations("{C829AA4B-FC19-432C-8606-BCF604ACFA35}") Is Nothing) Then
+                Return New ANA_ParametriRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("{C829AA4B-FC19-432C-8606-BCF604ACFA35}")),ANA_ParametriRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_genero_indagineRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_genero_indagine As DES_genero_indagineDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_genero_indagine = CType(Me.Table,DES_genero_indagineDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property id_gen() As String
+            Get
+                Return CType(Me(Me.tableDES_genero_indagine.id_genColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_genero_indagine.id_genColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetANA_ParametriRows() As ANA_ParametriRow()
+            If (Me.Table.ChildRelations("{E118E852-68BB-4737-8936-1B0FAD595D65}") Is Nothing) Then
+                Return New ANA_ParametriRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("{E118E852-68BB-4737-8936-1B0FAD595D65}")),ANA_ParametriRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_ParametriRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_Parametri As DES_ParametriDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_Parametri = CType(Me.Table,DES_ParametriDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property id_par() As String
+            Get
+                Return CType(Me(Me.tableDES_Parametri.id_parColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_Parametri.id_parColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetANA_ParametriRows() As ANA_ParametriRow()
+            If (Me.Table.ChildRelations("{7A7E4002-E182-42CC-9E23-600794109E21}") Is Nothing) Then
+                Return New ANA_ParametriRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("{7A7E4002-E182-42CC-9E23-600794109E21}")),ANA_ParametriRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_strati_litoRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_strati_lito As DES_strati_litoDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_strati_lito = CType(Me.Table,DES_strati_litoDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property strati_lito() As String
+            Get
+                Return CType(Me(Me.tableDES_strati_lito.strati_litoColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_strati_lito.strati_litoColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_tipo_coorRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_tipo_coor As DES_tipo_coorDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_tipo_coor = CType(Me.Table,DES_tipo_coorDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tipo_coor() As String
+            Get
+                Return CType(Me(Me.tableDES_tipo_coor.tipo_coorColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_tipo_coor.tipo_coorColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class DES_tipo_indagineRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDES_tipo_indagine As DES_tipo_indagineDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDES_tipo_indagine = CType(Me.Table,DES_tipo_indagineDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property id_tip() As String
+            Get
+                Return CType(Me(Me.tableDES_tipo_indagine.id_tipColumn),String)
+            End Get
+            Set
+                Me(Me.tableDES_tipo_indagine.id_tipColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetANA_ParametriRows() As ANA_ParametriRow()
+            If (Me.Table.ChildRelations("{48AE2273-D24B-488C-85F8-76BB5371F78D}") Is Nothing) Then
+                Return New ANA_ParametriRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("{48AE2273-D24B-488C-85F8-76BB5371F78D}")),ANA_ParametriRow())
+            End If
+        End Function
     End Class
     
 End Class

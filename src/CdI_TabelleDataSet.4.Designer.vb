@@ -8,6 +8,200 @@ Partial Public Class CdI_TabelleDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableParametri_Lineari = CType(Me.Table,Parametri_LineariDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property pkey_indln() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.pkey_indlnColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'pkey_indln' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.pkey_indlnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property pkey_parln() As Integer
+            Get
+                Return CType(Me(Me.tableParametri_Lineari.pkey_parlnColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.pkey_parlnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tipo_parln() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.tipo_parlnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'tipo_parln' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.tipo_parlnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID_PARLN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.ID_PARLNColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID_PARLN' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.ID_PARLNColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property valore() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.valoreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'valore' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.valoreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property attend_mis() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.attend_misColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'attend_mis' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.attend_misColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property note_par() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.note_parColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'note_par' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.note_parColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property data_par() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametri_Lineari.data_parColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'data_par' in table 'Parametri_Lineari' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametri_Lineari.data_parColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Indagini_LineariRow() As Indagini_LineariRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Indagini_LineariParametri_Lineari")),Indagini_LineariRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("Indagini_LineariParametri_Lineari"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ispkey_indlnNull() As Boolean
+            Return Me.IsNull(Me.tableParametri_Lineari.pkey_indlnColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setpkey_indlnNull()
+            Me(Me.tableParametri_Lineari.pkey_indlnColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Istipo_parlnNull() As Boolean
+            Return Me.IsNull(Me.tableParametri_Lineari.tipo_parlnColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Settipo_parlnNull()
+            Me(Me.tableParametri_Lineari.tipo_parlnColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsID_PARLNNull() As Boolean
+            Return Me.IsNull(Me.tableParametri_Lineari.ID_PARLNColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetID_PARLNNull()
+            Me(Me.tableParametri_Lineari.ID_PARLNColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsvaloreNull() As Boolean
+            Return Me.IsNull(Me.tableParametri_Lineari.valoreColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetvaloreNull()
+            Me(Me.tableParametri_Lineari.valoreColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isattend_misNull() As Boolean
+            Return Me.IsNull(Me.tableParametri_Lineari.attend_misColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setattend_misNull()
+            Me(Me.tableParametri_Lineari.attend_misColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Isnote_parNull() As Boolean
             Return Me.IsNull(Me.tableParametri_Lineari.note_parColumn)
         End Function
@@ -576,6 +770,368 @@ Partial Public Class CdI_TabelleDataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ANA_ComuniRow() As ANA_ComuniRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("ANA_ComuniSito_Lineare")),ANA_ComuniRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("ANA_ComuniSito_Lineare"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isubicazione_provNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.ubicazione_provColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setubicazione_provNull()
+            Me(Me.tableSito_Lineare.ubicazione_provColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isubicazione_comNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.ubicazione_comColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setubicazione_comNull()
+            Me(Me.tableSito_Lineare.ubicazione_comColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsID_SLNNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.ID_SLNColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetID_SLNNull()
+            Me(Me.tableSito_Lineare.ID_SLNColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsAcoord_XNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.Acoord_XColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetAcoord_XNull()
+            Me(Me.tableSito_Lineare.Acoord_XColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsAcoord_YNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.Acoord_YColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetAcoord_YNull()
+            Me(Me.tableSito_Lineare.Acoord_YColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBcoord_XNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.Bcoord_XColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBcoord_XNull()
+            Me(Me.tableSito_Lineare.Bcoord_XColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBcoord_YNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.Bcoord_YColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBcoord_YNull()
+            Me(Me.tableSito_Lineare.Bcoord_YColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ismod_identcoordNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Lineare.mod_identcoordColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setmod_identcoordNull()
+            Me(Me.tableSito_Lineare.mod_identcoordColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetIndagini_LineariRows() As Indagini_LineariRow()
+            If (Me.Table.ChildRelations("Sito_LineareIndagini_Lineari") Is Nothing) Then
+                Return New Indagini_LineariRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Sito_LineareIndagini_Lineari")),Indagini_LineariRow())
+            End If
+        End Function
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class Sito_PuntualeRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSito_Puntuale As Sito_PuntualeDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSito_Puntuale = CType(Me.Table,Sito_PuntualeDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property pkey_spu() As Integer
+            Get
+                Return CType(Me(Me.tableSito_Puntuale.pkey_spuColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.pkey_spuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ubicazione_prov() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.ubicazione_provColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ubicazione_prov' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.ubicazione_provColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ubicazione_com() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.ubicazione_comColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ubicazione_com' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.ubicazione_comColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID_SPU() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.ID_SPUColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID_SPU' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.ID_SPUColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property coord_X() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.coord_XColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'coord_X' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.coord_XColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property coord_Y() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.coord_YColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'coord_Y' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.coord_YColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property mod_identcoord() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSito_Puntuale.mod_identcoordColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'mod_identcoord' in table 'Sito_Puntuale' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSito_Puntuale.mod_identcoordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ANA_ComuniRow() As ANA_ComuniRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("ANA_ComuniSito_Puntuale")),ANA_ComuniRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("ANA_ComuniSito_Puntuale"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isubicazione_provNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.ubicazione_provColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setubicazione_provNull()
+            Me(Me.tableSito_Puntuale.ubicazione_provColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isubicazione_comNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.ubicazione_comColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setubicazione_comNull()
+            Me(Me.tableSito_Puntuale.ubicazione_comColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsID_SPUNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.ID_SPUColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetID_SPUNull()
+            Me(Me.tableSito_Puntuale.ID_SPUColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Iscoord_XNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.coord_XColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setcoord_XNull()
+            Me(Me.tableSito_Puntuale.coord_XColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Iscoord_YNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.coord_YColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setcoord_YNull()
+            Me(Me.tableSito_Puntuale.coord_YColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ismod_identcoordNull() As Boolean
+            Return Me.IsNull(Me.tableSito_Puntuale.mod_identcoordColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setmod_identcoordNull()
+            Me(Me.tableSito_Puntuale.mod_identcoordColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetIndagini_PuntualiRows() As Indagini_PuntualiRow()
+            If (Me.Table.ChildRelations("Sito_PuntualeIndagini_Puntuali") Is Nothing) Then
+                Return New Indagini_PuntualiRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Sito_PuntualeIndagini_Puntuali")),Indagini_PuntualiRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class Sito_PuntualeRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Sito_PuntualeRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As Sito_PuntualeRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As Sito_PuntualeRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
