@@ -13,7 +13,7 @@ Module Program
         Dim ds As New CdI_TabelleDataSet()
         ds.ReadXml(args(0))
         For Each sp In ds.Sito_Puntuale
-            Console.WriteLine($"Sito puntuale {sp.ID_SPU} ({sp.ANA_ComuniRow.Comune})")
+            Console.WriteLine($"Sito puntuale {sp.ID_SPU} ({If(sp.ANA_ComuniRow?.Comune, "-")})")
             For Each ip In sp.GetIndagini_PuntualiRows()
                 Console.WriteLine($"  indagine {ip.ID_INDPU}")
                 For Each pp In ip.GetParametri_PuntualiRows()
@@ -25,7 +25,7 @@ Module Program
             Next
         Next
         For Each sl In ds.Sito_Lineare
-            Console.WriteLine($"Sito lineare {sl.ID_SLN} ({sl.ANA_ComuniRow.Comune})")
+            Console.WriteLine($"Sito lineare {sl.ID_SLN} ({If(sl.ANA_ComuniRow?.Comune, "-")})")
             For Each il In sl.GetIndagini_LineariRows()
                 Console.WriteLine($"  indagine {il.ID_INDLN}")
                 For Each pl In il.GetParametri_LineariRows()
