@@ -1,7 +1,7 @@
 Partial Public Class CdI_TabelleDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class Parametri_LineariRow
+    Public Class Parametri_LineariRow
         Inherits Global.System.Data.DataRow
         
         Private tableParametri_Lineari As Parametri_LineariDataTable
@@ -627,7 +627,7 @@ Partial Public Class CdI_TabelleDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class Sito_LineareRow
+    Public Class Sito_LineareRow
         Inherits Global.System.Data.DataRow
         
         Private tableSito_Lineare As Sito_LineareDataTable

@@ -626,7 +626,7 @@ Partial Public Class CdI_TabelleDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class CurveRow
+    Public Class CurveRow
         Inherits Global.System.Data.DataRow
         
         Private tableCurve As CurveDataTable

@@ -4,7 +4,7 @@ Option Explicit On
 Partial Public Class CdI_TabelleDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class DES_tipo_quotaRow
+    Public Class DES_tipo_quotaRow
         Inherits Global.System.Data.DataRow
         
         Private tableDES_tipo_quota As DES_tipo_quotaDataTable
@@ -376,7 +376,7 @@ Partial Public Class CdI_TabelleDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class Indagini_PuntualiRow
+    Public Class Indagini_PuntualiRow
         Inherits Global.System.Data.DataRow
         
         Private tableIndagini_Puntuali As Indagini_PuntualiDataTable
